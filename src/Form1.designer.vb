@@ -64,7 +64,7 @@ Partial Class Form1
     Friend WithEvents Label81 As System.Windows.Forms.Label
     Friend WithEvents Label82 As System.Windows.Forms.Label
     Friend WithEvents Label83 As System.Windows.Forms.Label
-    Friend WithEvents IvFa As System.Windows.Forms.PictureBox
+    Friend WithEvents BrideBex As System.Windows.Forms.PictureBox
     Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
     Friend WithEvents Ausgabe1 As System.Windows.Forms.Label
     Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
