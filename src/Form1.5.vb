@@ -310,17 +310,17 @@ Partial Public Class Form1
         Dim MyWandstärke As New Wandstärke
         ' Only the ceiling thickness is compared with the minimum for the storage temperature
         ' band. The warning does not stop the calculation.
-        If NTemp <= 60 And NTemp > -2 And CDbl(Me.WandDecke.Text) < 80 Then
+        If NTemp <= 60 And NTemp >= -2 And CDbl(Me.WandDecke.Text) < 80 Then
             MyWandstärke.Show()
 
         End If
-        If NTemp <= -3 And NTemp > -20 And CDbl(Me.WandDecke.Text) < 100 Then
+        If NTemp <= -3 And NTemp >= -20 And CDbl(Me.WandDecke.Text) < 100 Then
             MyWandstärke.Show()
         End If
-        If NTemp <= -21 And NTemp > -30 And CDbl(Me.WandDecke.Text) < 120 Then
+        If NTemp <= -21 And NTemp >= -30 And CDbl(Me.WandDecke.Text) < 120 Then
             MyWandstärke.Show()
         End If
-        If NTemp <= -31 And NTemp > -45 And CDbl(Me.WandDecke.Text) < 150 Then
+        If NTemp <= -31 And NTemp >= -45 And CDbl(Me.WandDecke.Text) < 150 Then
             MyWandstärke.Show()
         End If
 

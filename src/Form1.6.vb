@@ -88,9 +88,7 @@ Partial Public Class Form1
             myStartCell.Offset(10, 2).Value = Länge.Text
             myStartCell.Offset(11, 2).Value = Breite.Text
             myStartCell.Offset(12, 2).Value = Höhe.Text
-            ' CInt rounds each side to a whole number before multiplying, so 2.5 × 3.4 is stored
-            ' as 2 × 3 = 6.
-            myStartCell.Offset(14, 2).Value = CInt(Breite.Text) * CInt(Länge.Text)
+            myStartCell.Offset(14, 2).Value = CDbl(Breite.Text) * CDbl(Länge.Text)
             myStartCell.Offset(16, 2).Value = WandDecke.Text
             myStartCell.Offset(17, 2).Value = MatDecke.Text
 

@@ -22,6 +22,14 @@ Public Class Form1Tests
         Auslösen(Steuerelement, "Click", EventArgs.Empty)
     End Sub
 
+    ' Chooses a goods group and then one of its goods on tab Einbringung, the only tab on which the
+    ' program reads KälteDaten.txt.
+    Private Shared Sub Wählen(ByVal Form As Form1, ByVal Gruppe As String, ByVal Ware As String)
+        Form.TabControl1.SelectedIndex = 1
+        Form.ComboBox14.SelectedIndex = Form.ComboBox14.Items.IndexOf(Gruppe)
+        Form.ComboBox15.SelectedIndex = Form.ComboBox15.Items.IndexOf(Ware)
+    End Sub
+
     <Fact>
     Public Sub AlleFelderÜbernehmenDieWerteDerDecke()
         Using Form = Neu()
@@ -59,6 +67,67 @@ Public Class Form1Tests
                 Material(i).SelectedIndex = Material(i).Items.IndexOf("Polyuretan")
                 Assert.Equal("020", RWert(i).Text)
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WarengruppeListetNurIhreWaren()
+        Using Form = Neu()
+            Form.TabControl1.SelectedIndex = 1
+            Form.ComboBox14.SelectedIndex = Form.ComboBox14.Items.IndexOf("1 Fleisch")
+            Assert.Equal({"Rindfleisch frisch", "Schweinefleisch frisch", "Rindfleisch gefroren", "Geflügel gefroren"}, Form.ComboBox15.Items.Cast(Of String)())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WareFülltDieLagerdatenAusIhremSatz()
+        Using Form = Neu()
+            Wählen(Form, "1 Fleisch", "Rindfleisch gefroren")
+            Assert.Equal("-20", Form.Lagertemperatur.Text)
+            Assert.Equal("bis -18 °C", Form.temp.Text)
+            Assert.Equal("90", Form.Lagerfeuchte.Text)
+            Assert.Equal("bis 95 %", Form.FeuchteBis.Text)
+            Assert.Equal("-1,7", Form.Gefrierpunkt.Text)
+            Assert.Equal("3,2", Form.WKvG.Text)
+            Assert.Equal("230", Form.WKG.Text)
+            Assert.Equal("1,7", Form.WKnG.Text)
+            Assert.Equal("9 bis 12 Monate", Form.Lagerzeit.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BerechnungMitGefriergutZeigtAlleLeistungen()
+        Using Form = Neu()
+            Wählen(Form, "1 Fleisch", "Rindfleisch gefroren")
+            Form.WandDecke.Text = "100"
+            Klicken(Form.Button1)
+            Dim Zeilen = Function(Ausgabe As Label) Ausgabe.Text.Split({vbNewLine}, StringSplitOptions.None)
+            Assert.Same(Form.TabPage3, Form.TabControl1.SelectedTab)
+            Assert.Equal({"111 Watt", "111 Watt", "152 Watt", "152 Watt", "82 Watt", "131 Watt", "739 Watt"}, Zeilen(Form.Ausgabe11))
+            Assert.Equal({"", "22 Kelvin", "18 Kelvin", "272 Watt", "900 Watt", "122 Watt", "1293 Watt"}, Zeilen(Form.Ausgabe22))
+            Assert.Equal({"", "95 Watt", "100 Watt", "349 Watt", "92 Watt", "10 Watt", "646 Watt"}, Zeilen(Form.Ausgabe33))
+            Dim Summen = Zeilen(Form.Ausgabe44)
+            Assert.Equal({"739 Watt", "1293 Watt", "646 Watt", "2678 Watt", "536 Watt"}, Summen.Skip(2).Take(5))
+            Assert.Equal(CInt(Val(Summen(5))) + CInt(Val(Summen(6))) & " Watt", Summen(7))
+
+            Form.Lagertemperatur.Text = ""
+            Assert.Throws(Of InvalidCastException)(Sub() Form.Berechnung1())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DünneDeckeÖffnetWandstärkeMitDemBandende()
+        Using Form = Neu()
+            Form.Lagertemperatur.Text = "-20"
+            Form.WandDecke.Text = "60"
+            Form.Berechnung1()
+            Dim Dialog = Application.OpenForms.OfType(Of Wandstärke)().Single()
+            Klicken(Dialog.Button1)
+            Assert.True(Dialog.IsDisposed)
+            Form.Lagertemperatur.Text = "-1"
+            Form.WandDecke.Text = "80"
+            Form.Berechnung1()
+            Assert.Empty(Application.OpenForms.OfType(Of Wandstärke)())
         End Using
     End Sub
 
@@ -108,7 +177,7 @@ Public Class Form1Tests
                 Assert.Equal("Länge", Zelle(10, 0).StringCellValue)
                 Assert.Equal("3,0", Zelle(10, 2).StringCellValue)
                 Assert.Equal("2,2", Zelle(11, 2).StringCellValue)
-                Assert.Equal(6, Zelle(14, 2).NumericCellValue)
+                Assert.Equal(6.6, Zelle(14, 2).NumericCellValue, 6)
                 Assert.Equal("Gefriergut", Zelle(10, 4).StringCellValue)
                 Assert.Equal("Äpfel", Zelle(10, 6).StringCellValue)
                 Assert.Equal("338", Zelle(18, 6).StringCellValue)
@@ -122,6 +191,33 @@ Public Class Form1Tests
                 Assert.Equal("Kälteleistung gesamt", Zelle(49, 0).StringCellValue)
                 Assert.Equal(Form.ZS, Zelle(49, 3).NumericCellValue)
                 Assert.True(Form.ZS > 0)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TextdateiHältEingabenUndErgebnisse()
+        Using Form = Neu()
+            Wählen(Form, "1 Fleisch", "Rindfleisch gefroren")
+            Form.WandDecke.Text = "100"
+            Klicken(Form.Button1)
+            File.Delete("Kühlzelle.txt")
+            Klicken(Form.Button5)
+            Dim Bericht = File.ReadAllText("Kühlzelle.txt")
+            Assert.Contains("Fläche der Kühlzelle  : 6,6 m²", Bericht)
+            Assert.Contains("Gefriergut            : Rindfleisch gefroren", Bericht)
+            Assert.Contains("Lagertemperatur       : -20 °C", Bericht)
+            Assert.Contains("Verluste durch Einbringgut                  :  1293 Watt", Bericht)
+            Assert.Contains("Abzuführende Leistung                        : " & Form.ZS & " Watt", Bericht)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InfoFülltSeinenText()
+        Using Form = Neu()
+            Klicken(Form.Button2)
+            Using Dialog = Application.OpenForms.OfType(Of Info)().Single()
+                Assert.StartsWith(" Wir hoffen", Dialog.Label1.Text)
             End Using
         End Using
     End Sub
