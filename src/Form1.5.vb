@@ -169,8 +169,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Stored mass = usable area × height × fill value × factor × packing density. The factor comes
-    ''' from whichever radio button has TabStop set. If several are set, the last one wins. If none
-    ''' is set, the factor stays 0 and the mass is 0.
+    ''' from the checked radio button.
     ''' </summary>
     Function Masse()
         Dim Nutzfläche As Double
@@ -181,9 +180,9 @@ Partial Public Class Form1
         Dim Packungsdichten As Double = CInt(Me.Packungsdichte.Text * 10) / 10
         Nutzfläche = CInt((Me.Nutzfläche.Text * 100)) / 100
         Dim Volumen As Double = Nutzfläche * Höhe
-        If RadioButton1.TabStop = True Then Faktor = 2 / 10
-        If RadioButton2.TabStop = True Then Faktor = 2 / 12
-        If RadioButton3.TabStop = True Then Faktor = 2 / 14
+        If RadioButton1.Checked = True Then Faktor = 2 / 10
+        If RadioButton2.Checked = True Then Faktor = 2 / 12
+        If RadioButton3.Checked = True Then Faktor = 2 / 14
         Masse = Volumen * Füllung * Faktor * Packungsdichten
         ' Side effect: this writes the mass that Berechnung2 later reads from the same control.
         Eingabemasse.Text = CInt(Masse)
@@ -444,10 +443,10 @@ Partial Public Class Form1
             Leistung1 = Spreizung1 * Wärmemasse * KvG / 3.6
         End If
 
-        ' Below the freezing point, the spread always starts at the freezing point, whatever the
-        ' entry temperature.
+        ' Below the freezing point, the spread starts at the freezing point, or at the entry
+        ' temperature when the goods arrive already frozen.
         If Lagertemperatur < Gefrierpunkt Then
-            Spreizung2 = Gefrierpunkt - Lagertemperatur
+            Spreizung2 = Math.Min(Einbringtemperatur, Gefrierpunkt) - Lagertemperatur
             Leistung2 = Spreizung2 * Wärmemasse * inKgG / 3.6
         End If
 

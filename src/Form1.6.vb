@@ -69,12 +69,13 @@ Partial Public Class Form1
     End Sub
 
     Sub ExcelDaten()
+        Dim myExcel As Excel.ApplicationClass = Nothing
+        Dim myWorkBook As Excel.Workbook = Nothing
         Try
 
-            Dim myExcel As New Excel.ApplicationClass
+            myExcel = New Excel.ApplicationClass
             myExcel.Visible = False
 
-            Dim myWorkBook As Excel.Workbook
             Dim myWorkSheet As Excel.Worksheet
             Dim myStartCell As Excel.Range
 
@@ -125,6 +126,10 @@ Partial Public Class Form1
             myExcel = Nothing
 
         Catch ex As Exception
+            ' A failed export closes the workbook unsaved and quits Excel, so no hidden Excel keeps
+            ' the file open.
+            If Not myWorkBook Is Nothing Then myWorkBook.Close(False)
+            If Not myExcel Is Nothing Then myExcel.Quit()
             MessageBox.Show("Daten wurden nicht gespeichert !!!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -132,6 +137,9 @@ Partial Public Class Form1
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim gesamt As Integer
         Dim Verz = Environment.CurrentDirectory.ToString
+        ' Scaling by 10 and dividing again keeps one decimal of the area, e.g. 2.5 × 3.4 = 8.5 →
+        ' 85 → 8.5 m². Computed before the file is opened, so bad input leaves no open file.
+        gesamt = Breite.Text * Länge.Text * 10
 
         ' This overwrites Kühlzelle.txt in the current directory on every click, and Notepad then
         ' opens that same file.
@@ -146,9 +154,6 @@ Partial Public Class Form1
         fs.Write("Länge der Kühlzelle   : " & (Länge.Text) & " m" & System.Environment.NewLine)
         fs.Write("Breite der Kühlzelle  : " & (Breite.Text) & " m" & System.Environment.NewLine)
         fs.Write("Höhe der Kühlzelle    : " & (Höhe.Text) & " m" & System.Environment.NewLine)
-        ' Scaling by 10 and dividing again keeps one decimal of the area, e.g. 2.5 × 3.4 = 8.5 →
-        ' 85 → 8.5 m².
-        gesamt = Breite.Text * Länge.Text * 10
         fs.Write("Fläche der Kühlzelle  : " & (gesamt / 10) & " m²" & System.Environment.NewLine)
         fs.Write("Wandstärke            : " & (WandDecke.Text) & " mm" & System.Environment.NewLine)
         fs.Write("Material              : " & (MatDecke.Text) & System.Environment.NewLine)

@@ -110,6 +110,10 @@ Public Class Form1Tests
             Assert.Equal({"739 Watt", "1293 Watt", "646 Watt", "2678 Watt", "536 Watt"}, Summen.Skip(2).Take(5))
             Assert.Equal(CInt(Val(Summen(5))) + CInt(Val(Summen(6))) & " Watt", Summen(7))
 
+            Form.Einbringtemperatur.Text = "-10"
+            Form.Berechnung2()
+            Assert.Equal({"", "10 Kelvin", "0 Watt", "0 Watt", "67 Watt", "67 Watt"}, Zeilen(Form.Ausgabe22))
+
             Form.Lagertemperatur.Text = ""
             Assert.Throws(Of InvalidCastException)(Sub() Form.Berechnung1())
         End Using
@@ -138,6 +142,8 @@ Public Class Form1Tests
             Assert.Equal("338", Form.EingabeMasse.Text)
             Form.RadioButton2.Checked = True
             Assert.Equal("281", Form.EingabeMasse.Text)
+            Form.RadioButton1.Checked = True
+            Assert.Equal("338", Form.EingabeMasse.Text)
         End Using
     End Sub
 
@@ -218,6 +224,11 @@ Public Class Form1Tests
             Klicken(Form.Button2)
             Using Dialog = Application.OpenForms.OfType(Of Info)().Single()
                 Assert.StartsWith(" Wir hoffen", Dialog.Label1.Text)
+                ' Both links reach Process.Start, which throws under Mono (see README).
+                For Each Link In {Dialog.LinkLabel4, Dialog.LinkLabel5}
+                    Dim Fehler = Record.Exception(Sub() Auslösen(Link, "LinkClicked", New LinkLabelLinkClickedEventArgs(Link.Links(0))))
+                    Assert.IsType(Of ComponentModel.Win32Exception)(Fehler?.InnerException)
+                Next
             End Using
         End Using
     End Sub

@@ -39,7 +39,8 @@ Public Class Workbook
         End Using
     End Sub
 
-    Public Sub Close()
+    ' Nothing is written here: only Save writes the file, whatever SaveChanges says.
+    Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
         Mappe.Close()
     End Sub
 End Class
