@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft Excel's automation interface (Microsoft.Office.Interop.Excel): Excel and
-' COM can't be had here. It holds only the members that ExcelDaten (src/Form1.6.vb) calls; NPOI
+' COM can't be had here. It holds only the members that ExcelDaten (src/Form1.Ausgabe.vb) calls; NPOI
 ' reads the .xls workbook, writes the cells and saves it back to its path.
 Imports System.IO
 Imports NPOI.HSSF.UserModel
