@@ -9,7 +9,7 @@ Partial Public Class Form1
     Sub Ausgabe()
         ' Stunden.Text is converted to Integer here, so non-numeric text throws before any output
         ' is written.
-        Dim b As Integer = Stunden.Text
+        Dim Laufzeit As Integer = Stunden.Text
         Ausgabe4.Text = vbNewLine & "Kälteverluste durch"
         Ausgabe4.Text &= vbNewLine & "    - Transmission     :"
         Ausgabe4.Text &= vbNewLine & "    - Einbringgüter    :"
@@ -25,10 +25,11 @@ Partial Public Class Form1
         ' and the report read ML and ZS, so this must run before either of them.
         ZS = S1 + S2 + S3
         Ausgabe44.Text &= vbNewLine & ZS & " Watt"
-        ' Motor surcharge for short daily run time: ZS × (24 / b − 1). For example, 3000 W at b =
-        ' 16 h gives 3000 × 0.5 = 1500 W, and 24 h gives 0. The Double result is rounded into the
-        ' Integer. With b = 0 the quotient is infinite and the assignment throws.
-        ML = ZS * ((24 / b) - 1)
+        ' Motor surcharge for short daily run time: ZS × (24 / Laufzeit − 1). For example, 3000 W
+        ' at Laufzeit = 16 h gives 3000 × 0.5 = 1500 W, and 24 h gives 0. The Double result is
+        ' rounded into the Integer. With Laufzeit = 0 the quotient is infinite and the assignment
+        ' throws.
+        ML = ZS * ((24 / Laufzeit) - 1)
         Ausgabe44.Text &= vbNewLine & ML & " Watt"
         ZS = ZS + ML
         Ausgabe44.Text &= vbNewLine & ZS & " Watt"

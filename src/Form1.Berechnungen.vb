@@ -125,8 +125,8 @@ Partial Public Class Form1
 
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim MyFormImfo As New Info
-        MyFormImfo.Show()
+        Dim MyFormInfo As New Info
+        MyFormInfo.Show()
     End Sub
     Private Sub ComboBox14_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox14.SelectedIndexChanged
 
@@ -173,19 +173,18 @@ Partial Public Class Form1
     ''' </summary>
     Function Masse()
         Dim Nutzfläche As Double
-        Dim Packungsdichte As Double
         Dim Höhe As Double = CInt(Me.Höhe.Text * 10) / 10
         Dim Faktor As Double
         Dim Füllung As Double = CInt(Me.Füllung.Text * 10) / 10
-        Dim Packungsdichten As Double = CInt(Me.Packungsdichte.Text * 10) / 10
+        Dim Packungsdichte As Double = CInt(Me.Packungsdichte.Text * 10) / 10
         Nutzfläche = CInt((Me.Nutzfläche.Text * 100)) / 100
         Dim Volumen As Double = Nutzfläche * Höhe
         If RadioButton1.Checked = True Then Faktor = 2 / 10
         If RadioButton2.Checked = True Then Faktor = 2 / 12
         If RadioButton3.Checked = True Then Faktor = 2 / 14
-        Masse = Volumen * Füllung * Faktor * Packungsdichten
+        Masse = Volumen * Füllung * Faktor * Packungsdichte
         ' Side effect: this writes the mass that Berechnung2 later reads from the same control.
-        Eingabemasse.Text = CInt(Masse)
+        EingabeMasse.Text = CInt(Masse)
         Return Masse
 
     End Function
@@ -211,7 +210,7 @@ Partial Public Class Form1
         Nutzfläche.Text = NettoNutzfläche()
         Masse()
     End Sub
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Packungsdichte.TextChanged
+    Private Sub Packungsdichte_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Packungsdichte.TextChanged
 
     End Sub
     Private Sub Nutzfläche_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nutzfläche.TextChanged
@@ -352,19 +351,19 @@ Partial Public Class Form1
         VorderRWert = CInt(Me.RWertVorder.Text) / 1000
         VorderK = 1 / (VorderS / VorderRWert + 0.13 + 0.04)
         VorderT = TempVorder.Text
-        Dim Voedereis As Double = Tiefe * Höhe * VorderK * (VorderT - Lagertemperatur)
+        Dim Vordereis As Double = Tiefe * Höhe * VorderK * (VorderT - Lagertemperatur)
         Ausgabe1.Text = Ausgabe1.Text & vbNewLine & "Wand (vorne)  :  "
-        Ausgabe11.Text = Ausgabe11.Text & vbNewLine & CInt(Voedereis) & " Watt"
-        Zwischensumme = Zwischensumme + Voedereis
+        Ausgabe11.Text = Ausgabe11.Text & vbNewLine & CInt(Vordereis) & " Watt"
+        Zwischensumme = Zwischensumme + Vordereis
         '-----------------------------------------------------------------------------------------------------
         HintenS = CInt(Me.WandHinten.Text) / 1000
         HintenRWert = CInt(Me.RWertHinten.Text) / 1000
         HintenK = 1 / (HintenS / HintenRWert + 0.13 + 0.04)
         HintenT = TempHinten.Text
-        Dim Hintenthis As Double = Tiefe * Höhe * HintenK * (HintenT - Lagertemperatur)
+        Dim Hinteneis As Double = Tiefe * Höhe * HintenK * (HintenT - Lagertemperatur)
         Ausgabe1.Text = Ausgabe1.Text & vbNewLine & "Wand (hinten) :  "
-        Ausgabe11.Text = Ausgabe11.Text & vbNewLine & CInt(Hintenthis) & " Watt"
-        Zwischensumme = Zwischensumme + Hintenthis
+        Ausgabe11.Text = Ausgabe11.Text & vbNewLine & CInt(Hinteneis) & " Watt"
+        Zwischensumme = Zwischensumme + Hinteneis
         '-----------------------------------------------------------------------------------------------------
         DeckeS = CInt(Me.WandDecke.Text) / 1000
         DeckeRWert = CInt(Me.RWertDecke.Text) / 1000
@@ -382,10 +381,10 @@ Partial Public Class Form1
         ' The floor uses 0.13 + 0.08, as listed for the floor surface above.
         UnteK = 1 / (UnteS / UnteRWert + 0.13 + 0.08)
         UnteT = TempUnten.Text
-        Dim Untenthis As Double = Tiefe * Breite * UnteK * (UnteT - Lagertemperatur)
+        Dim Unteneis As Double = Tiefe * Breite * UnteK * (UnteT - Lagertemperatur)
         Ausgabe1.Text = Ausgabe1.Text & vbNewLine & "Boden         :  "
-        Ausgabe11.Text = Ausgabe11.Text & vbNewLine & CInt(Untenthis) & " Watt"
-        Zwischensumme = Zwischensumme + Untenthis
+        Ausgabe11.Text = Ausgabe11.Text & vbNewLine & CInt(Unteneis) & " Watt"
+        Zwischensumme = Zwischensumme + Unteneis
         ' S1 is kept in a field so that Berechnung3 can use it.
         S1 = CInt(Zwischensumme)
         Ausgabe1.Text = Ausgabe1.Text & vbNewLine & "        Summe :  "
