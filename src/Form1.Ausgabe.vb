@@ -59,7 +59,7 @@ Partial Public Class Form1
 
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Path1 = SaveFileDialog1.FileName
-            Dim Verz = Environment.CurrentDirectory.ToString
+            Dim Verz = Environment.CurrentDirectory
 
             ' The template overwrites any existing file at the chosen path. Path1 has to be set
             ' before ExcelDaten opens and fills that copy.
@@ -137,7 +137,7 @@ Partial Public Class Form1
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim gesamt As Integer
-        Dim Verz = Environment.CurrentDirectory.ToString
+        Dim Verz = Environment.CurrentDirectory
         ' Scaling by 10 and dividing again keeps one decimal of the area, e.g. 2.5 × 3.4 = 8.5 →
         ' 85 → 8.5 m². Computed before the file is opened, so bad input leaves no open file.
         gesamt = Breite.Text * Länge.Text * 10
@@ -209,7 +209,7 @@ Public Class clsKälteDaten
     ''' message and returns Nothing.
     ''' </summary>
     Public Function PrüfungDatei()
-        InfoPath = Environment.CurrentDirectory.ToString
+        InfoPath = Environment.CurrentDirectory
 
         If File.Exists(InfoPath & "\" & "KälteDaten.txt") = True Then
             Return "Datei vorhanden"

@@ -190,7 +190,7 @@ Partial Public Class Form1
     End Function
 
     Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar1.Scroll
-        Stunden.Text = CInt(HScrollBar1.Value)
+        Stunden.Text = HScrollBar1.Value
 
         ' Surcharge for running fewer than 24 hours a day. For example, 16 h gives 24 / 16 = 150
         ' %. A value of 0 makes CInt overflow.
@@ -270,7 +270,6 @@ Partial Public Class Form1
         Dim UnteT As Double
         Dim UnteS As Double
         Dim UnteRWert As Double
-        Dim UnteWL As Double
 
         Dim DeckeK As Double
         Dim DeckeT As Double
@@ -281,7 +280,6 @@ Partial Public Class Form1
         Dim LinksT As Double
         Dim LinksS As Double
         Dim LinksRWert As Double
-        Dim UK As Double
 
         Dim RechtsK As Double
         Dim RechtsT As Double
@@ -299,26 +297,23 @@ Partial Public Class Form1
         Dim HintenRWert As Double
 
         Dim Lagertemperatur As Double
-        Dim NTemp As Double
-        Dim ANTemp As Double
         'END Variablendefinitionen------------------------------------------
 
         Lagertemperatur = CInt(Me.Lagertemperatur.Text)
-        NTemp = CInt(Lagertemperatur)
         Dim MyWandstärke As New Wandstärke
         ' Only the ceiling thickness is compared with the minimum for the storage temperature
         ' band. The warning does not stop the calculation.
-        If NTemp <= 60 And NTemp >= -2 And CDbl(Me.WandDecke.Text) < 80 Then
+        If Lagertemperatur <= 60 And Lagertemperatur >= -2 And CDbl(Me.WandDecke.Text) < 80 Then
             MyWandstärke.Show()
 
         End If
-        If NTemp <= -3 And NTemp >= -20 And CDbl(Me.WandDecke.Text) < 100 Then
+        If Lagertemperatur <= -3 And Lagertemperatur >= -20 And CDbl(Me.WandDecke.Text) < 100 Then
             MyWandstärke.Show()
         End If
-        If NTemp <= -21 And NTemp >= -30 And CDbl(Me.WandDecke.Text) < 120 Then
+        If Lagertemperatur <= -21 And Lagertemperatur >= -30 And CDbl(Me.WandDecke.Text) < 120 Then
             MyWandstärke.Show()
         End If
-        If NTemp <= -31 And NTemp >= -45 And CDbl(Me.WandDecke.Text) < 150 Then
+        If Lagertemperatur <= -31 And Lagertemperatur >= -45 And CDbl(Me.WandDecke.Text) < 150 Then
             MyWandstärke.Show()
         End If
 
@@ -473,7 +468,7 @@ Partial Public Class Form1
         Ausgabe22.Text = Ausgabe22.Text & vbNewLine & CInt(Leistung1) & " Watt"
         Ausgabe22.Text = Ausgabe22.Text & vbNewLine & CInt(Gefrierleistung) & " Watt"
         Ausgabe22.Text = Ausgabe22.Text & vbNewLine & CInt(Leistung2) & " Watt"
-        Ausgabe22.Text = Ausgabe22.Text & vbNewLine & CInt(S2) & " Watt"
+        Ausgabe22.Text = Ausgabe22.Text & vbNewLine & S2 & " Watt"
 
 
     End Sub
@@ -530,7 +525,7 @@ Partial Public Class Form1
 
         'berechnung der Türöffnungen
         mWärmeeintrag = Volumen * 5
-        kLasten = CInt(kAnzahl * 5)
+        kLasten = kAnzahl * 5
         kLastn = kLasten / 60
         Wärmeeintrag = mWärmeeintrag * kLastn
         Türlast = Wärmeeintrag * 1.2 * 0.334 * Spreizung / 24
